@@ -238,6 +238,7 @@ Public Class Form1
         'URL指定ウェブページをNavigateする
         If tstURL.Text = "" Then
             MsgBox("ツリーからウェブサイトを選択してください", 0 & 64)
+            Exit Sub
         End If
 
         ' A pane hidden by the current layout can still be active. It then navigates out of sight.

@@ -97,6 +97,7 @@ Public Class Form2
         ' Reading and saving both use Encoding.Default, the system ANSI code page, so the file
         ' keeps one encoding.
         Dim sr As New StreamReader(filePath, Encoding.Default)
+        If Err.Number <> 0 Then Exit Sub
         Dim sb As StringBuilder
         sb = New StringBuilder(CInt(New FileInfo(filePath).Length))
 

@@ -1,0 +1,93 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+' フォームはスレッドをまたいで動かさないので、テストは一つずつ実行する。
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' テストの下回り。フォームの既定インスタンス（My.Forms）はスレッドごとなので、各テストを
+''' 専用のスレッドで実行し、毎回新しいフォームから始める。
+''' </summary>
+Friend Module Ui
+
+    Friend ReadOnly Property Forms As Global.TileBrowser.My.MyProject.MyForms
+        Get
+            Return Global.TileBrowser.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' body を専用スレッドで実行し、終わったら開いたフォームを破棄する。戻らないときは失敗とする。
+    ''' </summary>
+    Friend Sub Run(ByVal body As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim worker As New Thread(
+            Sub()
+                Try
+                    body()
+                Catch ex As Exception
+                    failure = ExceptionDispatchInfo.Capture(ex)
+                Finally
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        worker.IsBackground = True
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        If Not worker.Join(60000) Then Throw New TimeoutException("テストが戻りませんでした")
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' action の間に出たメッセージボックスに answer で答え、出た数を返す。
+    ''' </summary>
+    Friend Function Answering(ByVal answer As DialogResult, ByVal action As Action) As Integer
+        Dim boxes As Integer = 0
+        Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tmr.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                    If f.Modal AndAlso f.DialogResult = DialogResult.None Then
+                        boxes += 1
+                        f.DialogResult = answer
+                    End If
+                Next
+            End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Dispose()
+        End Try
+        Return boxes
+    End Function
+
+    ''' <summary>
+    ''' 利用者がつまみを動かしたときと同じく、値を変えて Scroll イベントを起こす。
+    ''' </summary>
+    Friend Sub Slide(ByVal bar As TrackBar, ByVal value As Integer)
+        bar.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(bar, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' メイン画面とオプション画面を開く（ツール → オプション）。
+    ''' </summary>
+    Friend Sub OpenOptions()
+        Forms.Form1.Show()
+        Forms.Form1.オプションSToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' オプション画面の内容にサイト一覧を入れてツリー登録する。
+    ''' </summary>
+    Friend Sub Register(ByVal siteList As String)
+        OpenOptions()
+        Forms.Form2.txtSaveData.Text = siteList
+        Forms.Form2.btnTreeSetData.PerformClick()
+    End Sub
+
+End Module
