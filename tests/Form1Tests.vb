@@ -3,8 +3,6 @@
 ''' </summary>
 Public Class Form1Tests
 
-    Private Const Sites As String = "サイト一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/" & vbCrLf & "サイトB" & vbCrLf & "http://b.example/" & vbCrLf
-
     ''' <summary>起動時と同じく、MyApplication からメインフォームを作らせる。</summary>
     Private Class Start
         Inherits Global.TileBrowser.My.MyApplication

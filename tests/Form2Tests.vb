@@ -91,7 +91,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub TreeRegistrationMakesOneChildPerSite()
         Run(Sub()
-                Register("サイト一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/" & vbCrLf & "サイトB" & vbCrLf & "http://b.example/")
+                Register(Sites)
                 Dim tree As TreeView = Forms.Form1.TreeView1
                 Assert.Equal(1, tree.Nodes.Count)
                 Dim root As TreeNode = tree.Nodes(0)

@@ -11,6 +11,9 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
 
+    ''' <summary>二つのサイトを持つサイト一覧（1行目は読み飛ばされる）。</summary>
+    Friend Const Sites As String = "サイト一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/" & vbCrLf & "サイトB" & vbCrLf & "http://b.example/" & vbCrLf
+
     Friend ReadOnly Property Forms As Global.TileBrowser.My.MyProject.MyForms
         Get
             Return Global.TileBrowser.My.MyProject.Forms
