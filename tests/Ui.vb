@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
-' フォームはスレッドをまたいで動かさないので、テストは一つずつ実行する。
+' Mono の WinForms は二つのスレッドで同時にフォームを作ると止まるので、テストは一つずつ実行する。
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
