@@ -118,4 +118,39 @@ Public Class Form1Tests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub FilePickersPutTheChosenPath()
+        Dim path As String = IO.Path.GetTempFileName()
+        Try
+            Run(Sub()
+                    OpenOptions()
+                    Choosing(path, Sub() Forms.Form1.ToolStripButton1.PerformClick())
+                    Assert.Equal("file:///" & path, Forms.Form1.tstURL.Text)
+                    Choosing(path, Sub() Forms.Form2.btnFilePath.PerformClick())
+                    Assert.Equal(path, Forms.Form2.txtFilePass.Text)
+                End Sub)
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AboutIsAModalDialog()
+        Run(Sub()
+                Forms.Form1.Show()
+                Assert.Equal(1, Answering(DialogResult.OK, Sub() Forms.Form1.バージョン情報VToolStripMenuItem.PerformClick()))
+                Assert.Equal(DialogResult.OK, Forms.Form4.DialogResult)
+                Assert.False(Forms.Form4.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesEveryForm()
+        Run(Sub()
+                OpenOptions()
+                Forms.Form1.終了XToolStripMenuItem.PerformClick()
+                Assert.Empty(Application.OpenForms)
+            End Sub)
+    End Sub
+
 End Class

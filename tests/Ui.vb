@@ -48,6 +48,20 @@ Friend Module Ui
     ''' action の間に出たメッセージボックスに answer で答え、出た数を返す。
     ''' </summary>
     Friend Function Answering(ByVal answer As DialogResult, ByVal action As Action) As Integer
+        Return Answering(Sub(f) f.DialogResult = answer, action)
+    End Function
+
+    ''' <summary>
+    ''' action の間に出たファイルを開く画面で、利用者と同じく path を入れて OK を押す。
+    ''' </summary>
+    Friend Sub Choosing(ByVal path As String, ByVal action As Action)
+        Answering(Sub(f)
+                      f.ActiveControl.Text = path
+                      CType(f.AcceptButton, Button).PerformClick()
+                  End Sub, action)
+    End Sub
+
+    Private Function Answering(ByVal answer As Action(Of Form), ByVal action As Action) As Integer
         Dim boxes As Integer = 0
         Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler tmr.Tick,
@@ -55,7 +69,7 @@ Friend Module Ui
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                     If f.Modal AndAlso f.DialogResult = DialogResult.None Then
                         boxes += 1
-                        f.DialogResult = answer
+                        answer(f)
                     End If
                 Next
             End Sub
