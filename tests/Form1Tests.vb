@@ -120,18 +120,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub FilePickersPutTheChosenPath()
-        Dim path As String = IO.Path.GetTempFileName()
-        Try
-            Run(Sub()
-                    OpenOptions()
-                    Choosing(path, Sub() Forms.Form1.ToolStripButton1.PerformClick())
-                    Assert.Equal("file:///" & path, Forms.Form1.tstURL.Text)
-                    Choosing(path, Sub() Forms.Form2.btnFilePath.PerformClick())
-                    Assert.Equal(path, Forms.Form2.txtFilePass.Text)
-                End Sub)
-        Finally
-            IO.File.Delete(path)
-        End Try
+        RunWithTempFile(Sub(path)
+                            OpenOptions()
+                            Choosing(path, Sub() Forms.Form1.ToolStripButton1.PerformClick())
+                            Assert.Equal("file:///" & path, Forms.Form1.tstURL.Text)
+                            Choosing(path, Sub() Forms.Form2.btnFilePath.PerformClick())
+                            Assert.Equal(path, Forms.Form2.txtFilePass.Text)
+                        End Sub)
     End Sub
 
     <Fact>

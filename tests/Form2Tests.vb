@@ -43,49 +43,39 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub SaveWritesTextAndClearAsksFirst()
-        Dim path As String = IO.Path.GetTempFileName()
-        Try
-            Run(Sub()
-                    OpenOptions()
-                    Dim f2 = Forms.Form2
-                    f2.txtFilePass.Text = path
-                    f2.txtSaveData.Text = "一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/"
-                    f2.btnSaveData.PerformClick()
-                    Assert.Equal(f2.txtSaveData.Text, File.ReadAllText(path, Encoding.Default))
+        RunWithTempFile(Sub(path)
+                            OpenOptions()
+                            Dim f2 = Forms.Form2
+                            f2.txtFilePass.Text = path
+                            f2.txtSaveData.Text = "一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/"
+                            f2.btnSaveData.PerformClick()
+                            Assert.Equal(f2.txtSaveData.Text, File.ReadAllText(path, Encoding.Default))
 
-                    Assert.Equal(1, Answering(DialogResult.Cancel, Sub() f2.Button1.PerformClick()))
-                    Assert.NotEqual("", f2.txtSaveData.Text)
-                    Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.Button1.PerformClick()))
-                    Assert.Equal("", f2.txtSaveData.Text)
-                    Assert.Equal(0, Answering(DialogResult.OK, Sub() f2.Button1.PerformClick()))
-                End Sub)
-        Finally
-            File.Delete(path)
-        End Try
+                            Assert.Equal(1, Answering(DialogResult.Cancel, Sub() f2.Button1.PerformClick()))
+                            Assert.NotEqual("", f2.txtSaveData.Text)
+                            Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.Button1.PerformClick()))
+                            Assert.Equal("", f2.txtSaveData.Text)
+                            Assert.Equal(0, Answering(DialogResult.OK, Sub() f2.Button1.PerformClick()))
+                        End Sub)
     End Sub
 
     <Fact>
     Public Sub ReadLeavesTextEmptyForAMissingFileAndReadsLines()
-        Dim path As String = IO.Path.GetTempFileName()
-        Try
-            File.WriteAllText(path, "一覧" & vbLf & "サイトA" & vbLf & "http://a.example/", Encoding.Default)
-            Run(Sub()
-                    OpenOptions()
-                    Dim f2 = Forms.Form2
-                    Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.btnReadData.PerformClick()))
+        RunWithTempFile(Sub(path)
+                            File.WriteAllText(path, "一覧" & vbLf & "サイトA" & vbLf & "http://a.example/", Encoding.Default)
+                            OpenOptions()
+                            Dim f2 = Forms.Form2
+                            Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.btnReadData.PerformClick()))
 
-                    f2.txtSaveData.Text = "前の内容"
-                    f2.txtFilePass.Text = path & ".none"
-                    f2.btnReadData.PerformClick()
-                    Assert.Equal("", f2.txtSaveData.Text)
+                            f2.txtSaveData.Text = "前の内容"
+                            f2.txtFilePass.Text = path & ".none"
+                            f2.btnReadData.PerformClick()
+                            Assert.Equal("", f2.txtSaveData.Text)
 
-                    f2.txtFilePass.Text = path
-                    f2.btnReadData.PerformClick()
-                    Assert.Equal("一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/" & vbCrLf, f2.txtSaveData.Text)
-                End Sub)
-        Finally
-            File.Delete(path)
-        End Try
+                            f2.txtFilePass.Text = path
+                            f2.btnReadData.PerformClick()
+                            Assert.Equal("一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/" & vbCrLf, f2.txtSaveData.Text)
+                        End Sub)
     End Sub
 
     <Fact>

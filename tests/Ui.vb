@@ -45,6 +45,18 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' 一時ファイルを作り、そのパスを body に渡して Run で実行し、終わったらファイルを消す。
+    ''' </summary>
+    Friend Sub RunWithTempFile(ByVal body As Action(Of String))
+        Dim path As String = IO.Path.GetTempFileName()
+        Try
+            Run(Sub() body(path))
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' action の間に出たメッセージボックスに answer で答え、出た数を返す。
     ''' </summary>
     Friend Function Answering(ByVal answer As DialogResult, ByVal action As Action) As Integer
