@@ -85,6 +85,12 @@ Public Class Form1
 
     End Sub
 
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        'URL入力中のCtrl+Vは左右2画面にせず貼り付けにする
+        If tstURL.Focused AndAlso keyData = (Keys.Control Or Keys.V) Then Return False
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub tsm4画面_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsm4画面.Click
         '4画面
         TableLayoutPanel1.ColumnStyles(2) = New ColumnStyle(SizeType.Percent, 100)

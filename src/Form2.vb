@@ -126,6 +126,7 @@ Public Class Form2
 
         sw.Write(txtSaveData.Text)
         sw.Close()
+        If Err.Number <> 0 Then MsgBox("設定ファイルを保存できませんでした", 0 + 48)
 
         Exit Sub
 
@@ -133,8 +134,6 @@ Public Class Form2
     End Sub
 
     Private Sub btnTreeSetData_Click(sender As System.Object, e As System.EventArgs) Handles btnTreeSetData.Click
-
-        Form1.TreeView1.Nodes.Clear()
 
         On Error Resume Next
 
@@ -160,6 +159,7 @@ Public Class Form2
             Dim MB As String = MsgBox("設定内容が消去されますがよろしいですか", MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
 
             If MB = 2 Then
+                Form1.TreeView1.EndUpdate()
                 Exit Sub
             End If
 
@@ -169,7 +169,7 @@ Public Class Form2
 
         myNode(0) = Form1.TreeView1.Nodes.Insert(0, "root", "ウェブサイト")
 
-        For i = 0 To txtSaveData.Lines.Length
+        For i = 0 To (txtSaveData.Lines.Length - 1) \ 2 - 1
 
             ' Lines after the first are read in pairs: the odd line is the node text and the even
             ' line after it is the key. For i = 0 the node gets text Lines(1) and key Lines(2);

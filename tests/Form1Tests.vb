@@ -52,6 +52,13 @@ Public Class Form1Tests
                         Assert.Equal(item Is items(i), item.Checked)
                     Next
                 Next
+                ' URL欄での Ctrl+V は貼り付けに残し、ほかでは左右2画面にする。
+                f1.tstURL.Focus()
+                Assert.False(Press(f1.tstURL.Control, Keys.Control Or Keys.V))
+                AssertLayout(0, 0)
+                f1.TreeView1.Focus()
+                Assert.True(Press(f1.TreeView1, Keys.Control Or Keys.V))
+                AssertLayout(100, 0)
             End Sub)
     End Sub
 

@@ -48,8 +48,10 @@ Public Class Form2Tests
                             Dim f2 = Forms.Form2
                             f2.txtFilePass.Text = path
                             f2.txtSaveData.Text = "一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/"
-                            f2.btnSaveData.PerformClick()
+                            Assert.Equal(0, Answering(DialogResult.OK, Sub() f2.btnSaveData.PerformClick()))
                             Assert.Equal(f2.txtSaveData.Text, File.ReadAllText(path, Encoding.Default))
+                            f2.txtFilePass.Text = IO.Path.Combine(path, "保存先")
+                            Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.btnSaveData.PerformClick()))
 
                             Assert.Equal(1, Answering(DialogResult.Cancel, Sub() f2.Button1.PerformClick()))
                             Assert.NotEqual("", f2.txtSaveData.Text)
@@ -90,9 +92,16 @@ Public Class Form2Tests
                 Assert.Equal({"サイトA", "サイトB"}, root.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
                 Assert.Equal({"http://a.example/", "http://b.example/"}, root.Nodes.Cast(Of TreeNode).Select(Function(n) n.Name))
 
+                ' 木があれば上書きの前に聞き、キャンセルなら木はそのまま。
+                Forms.Form2.txtSaveData.Text = "一覧" & vbCrLf & "サイトC" & vbCrLf & "http://c.example/"
+                Assert.Equal(1, Answering(DialogResult.Cancel, Sub() Forms.Form2.btnTreeSetData.PerformClick()))
+                Assert.Equal(2, tree.Nodes(0).Nodes.Count)
+                Assert.Equal(1, Answering(DialogResult.OK, Sub() Forms.Form2.btnTreeSetData.PerformClick()))
+                Assert.Equal({"サイトC"}, tree.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+
                 Forms.Form2.txtSaveData.Text = ""
                 Assert.Equal(1, Answering(DialogResult.OK, Sub() Forms.Form2.btnTreeSetData.PerformClick()))
-                Assert.Equal(0, tree.Nodes.Count)
+                Assert.Equal(1, tree.Nodes.Count)
             End Sub)
     End Sub
 

@@ -103,6 +103,14 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' target にフォーカスがあるときにキーを押したのと同じく、keys を ProcessCmdKey に渡す。
+    ''' </summary>
+    Friend Function Press(ByVal target As Control, ByVal keys As Keys) As Boolean
+        Dim msg As Message = Message.Create(target.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero)
+        Return CBool(GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {msg, keys}))
+    End Function
+
+    ''' <summary>
     ''' メイン画面とオプション画面を開く（ツール → オプション）。
     ''' </summary>
     Friend Sub OpenOptions()
