@@ -12,7 +12,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trbSubColumnWidth.Scroll, trbSubColumnWidth.Scroll
+    Private Sub trbSubColumnWidth_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trbSubColumnWidth.Scroll
 
         ' The 0 to 100 value is used directly as column 2's percent size.
         Form1.TableLayoutPanel1.ColumnStyles.Item(2) = New ColumnStyle(SizeType.Percent, trbSubColumnWidth.Value)
@@ -20,7 +20,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub TrackBar2_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trbSubRowWidth.Scroll, trbSubRowWidth.Scroll
+    Private Sub trbSubRowWidth_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trbSubRowWidth.Scroll
 
         Form1.TableLayoutPanel1.RowStyles.Item(1) = New RowStyle(SizeType.Percent, trbSubRowWidth.Value)
         lbltrbSubRowWidth.Text = trbSubRowWidth.Value
