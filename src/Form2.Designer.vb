@@ -39,7 +39,7 @@ Partial Class Form2
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.btnFilePath = New System.Windows.Forms.Button()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.txtFilePass = New System.Windows.Forms.TextBox()
+        Me.txtFilePath = New System.Windows.Forms.TextBox()
         Me.txtSaveData = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.btnClose = New System.Windows.Forms.Button()
@@ -191,7 +191,7 @@ Partial Class Form2
         '
         Me.GroupBox2.Controls.Add(Me.btnFilePath)
         Me.GroupBox2.Controls.Add(Me.Label5)
-        Me.GroupBox2.Controls.Add(Me.txtFilePass)
+        Me.GroupBox2.Controls.Add(Me.txtFilePath)
         Me.GroupBox2.Controls.Add(Me.txtSaveData)
         Me.GroupBox2.Controls.Add(Me.Label4)
         Me.GroupBox2.Location = New System.Drawing.Point(10, 170)
@@ -220,12 +220,12 @@ Partial Class Form2
         Me.Label5.TabIndex = 5
         Me.Label5.Text = "内容"
         '
-        'txtFilePass
+        'txtFilePath
         '
-        Me.txtFilePass.Location = New System.Drawing.Point(10, 34)
-        Me.txtFilePass.Name = "txtFilePass"
-        Me.txtFilePass.Size = New System.Drawing.Size(350, 19)
-        Me.txtFilePass.TabIndex = 4
+        Me.txtFilePath.Location = New System.Drawing.Point(10, 34)
+        Me.txtFilePath.Name = "txtFilePath"
+        Me.txtFilePath.Size = New System.Drawing.Size(350, 19)
+        Me.txtFilePath.TabIndex = 4
         '
         'txtSaveData
         '
@@ -341,7 +341,7 @@ Partial Class Form2
     Friend WithEvents lblOpacity As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents txtFilePass As System.Windows.Forms.TextBox
+    Friend WithEvents txtFilePath As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents btnFilePath As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog

@@ -81,7 +81,7 @@ Public Class Form2
         ' Errors such as a missing file are skipped, leaving the text box empty.
         On Error Resume Next
 
-        If txtFilePass.Text = "" Then
+        If txtFilePath.Text = "" Then
 
             MsgBox("設定ファイルパスの設定を行ってください", 0 + 64)
 
@@ -89,7 +89,7 @@ Public Class Form2
 
         End If
 
-        Dim filePath As String = txtFilePass.Text
+        Dim filePath As String = txtFilePath.Text
 
         ' 古い文字列を破棄しておく
         Me.txtSaveData.Clear()
@@ -120,7 +120,7 @@ Public Class Form2
 
         On Error Resume Next
 
-        Dim filePath As String = txtFilePass.Text
+        Dim filePath As String = txtFilePath.Text
         Dim sw As New StreamWriter( _
             filePath, False, Encoding.Default)
 
@@ -195,7 +195,7 @@ Public Class Form2
         If ofd.ShowDialog() = _
             Windows.Forms.DialogResult.OK Then
 
-            txtFilePass.Text = ofd.FileName
+            txtFilePath.Text = ofd.FileName
 
         End If
 

@@ -132,7 +132,7 @@ Public Class Form1Tests
                             Choosing(path, Sub() Forms.Form1.ToolStripButton1.PerformClick())
                             Assert.Equal("file:///" & path, Forms.Form1.tstURL.Text)
                             Choosing(path, Sub() Forms.Form2.btnFilePath.PerformClick())
-                            Assert.Equal(path, Forms.Form2.txtFilePass.Text)
+                            Assert.Equal(path, Forms.Form2.txtFilePath.Text)
                         End Sub)
     End Sub
 

@@ -46,11 +46,11 @@ Public Class Form2Tests
         RunWithTempFile(Sub(path)
                             OpenOptions()
                             Dim f2 = Forms.Form2
-                            f2.txtFilePass.Text = path
+                            f2.txtFilePath.Text = path
                             f2.txtSaveData.Text = "一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/"
                             Assert.Equal(0, Answering(DialogResult.OK, Sub() f2.btnSaveData.PerformClick()))
                             Assert.Equal(f2.txtSaveData.Text, File.ReadAllText(path, Encoding.Default))
-                            f2.txtFilePass.Text = IO.Path.Combine(path, "保存先")
+                            f2.txtFilePath.Text = IO.Path.Combine(path, "保存先")
                             Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.btnSaveData.PerformClick()))
 
                             Assert.Equal(1, Answering(DialogResult.Cancel, Sub() f2.Button1.PerformClick()))
@@ -70,11 +70,11 @@ Public Class Form2Tests
                             Assert.Equal(1, Answering(DialogResult.OK, Sub() f2.btnReadData.PerformClick()))
 
                             f2.txtSaveData.Text = "前の内容"
-                            f2.txtFilePass.Text = path & ".none"
+                            f2.txtFilePath.Text = path & ".none"
                             f2.btnReadData.PerformClick()
                             Assert.Equal("", f2.txtSaveData.Text)
 
-                            f2.txtFilePass.Text = path
+                            f2.txtFilePath.Text = path
                             f2.btnReadData.PerformClick()
                             Assert.Equal("一覧" & vbCrLf & "サイトA" & vbCrLf & "http://a.example/" & vbCrLf, f2.txtSaveData.Text)
                         End Sub)
