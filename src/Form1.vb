@@ -243,7 +243,7 @@ Public Class Form1
     Private Sub tslGoURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tslGoURL.Click
         'URL指定ウェブページをNavigateする
         If tstURL.Text = "" Then
-            MsgBox("ツリーからウェブサイトを選択してください", 0 & 64)
+            MsgBox("ツリーからウェブサイトを選択してください", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
             Exit Sub
         End If
 

@@ -31,9 +31,9 @@ Public Class Form2
 
         Select Case ckbTopMost.Checked
 
-            Case "True"
+            Case True
                 Form1.TopMost = True
-            Case "False"
+            Case False
                 Form1.TopMost = False
         End Select
 
@@ -60,10 +60,10 @@ Public Class Form2
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         If txtSaveData.Text <> "" Then
-            Dim MB As String = MsgBox("設定内容が消去されますがよろしいですか", MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
+            Dim MB As MsgBoxResult = MsgBox("設定内容が消去されますがよろしいですか", MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
 
-            ' MsgBox returns 1 for OK; any other answer leaves the text as it is.
-            If MB = 1 Then
+            ' Any answer but OK leaves the text as it is.
+            If MB = MsgBoxResult.Ok Then
                 txtSaveData.Clear()
             Else
                 Exit Sub
@@ -83,7 +83,7 @@ Public Class Form2
 
         If txtFilePath.Text = "" Then
 
-            MsgBox("設定ファイルパスの設定を行ってください", 0 + 64)
+            MsgBox("設定ファイルパスの設定を行ってください", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
 
             Exit Sub
 
@@ -126,7 +126,7 @@ Public Class Form2
 
         sw.Write(txtSaveData.Text)
         sw.Close()
-        If Err.Number <> 0 Then MsgBox("設定ファイルを保存できませんでした", 0 + 48)
+        If Err.Number <> 0 Then MsgBox("設定ファイルを保存できませんでした", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
 
         Exit Sub
 
@@ -144,7 +144,7 @@ Public Class Form2
 
         If txtSaveData.Text = "" Then
 
-            MsgBox("設定ファイルを読み込んでください", 0 + 64)
+            MsgBox("設定ファイルを読み込んでください", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
 
             Exit Sub
 
@@ -156,9 +156,9 @@ Public Class Form2
 
         If CntAll > 0 Then
 
-            Dim MB As String = MsgBox("設定内容が消去されますがよろしいですか", MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
+            Dim MB As MsgBoxResult = MsgBox("設定内容が消去されますがよろしいですか", MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
 
-            If MB = 2 Then
+            If MB = MsgBoxResult.Cancel Then
                 Form1.TreeView1.EndUpdate()
                 Exit Sub
             End If
