@@ -126,8 +126,6 @@ Public Class Form1
 
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
 
-        Dim frm2 As Form = Me.ActiveMdiChild
-
         Node = TreeView1.SelectedNode
 
         'ツールメニューにサイト名とURLを表示

@@ -138,7 +138,6 @@ Public Class Form2
         On Error Resume Next
 
         Dim CntAll As Integer
-        Dim myNode(0) As TreeNode
 
         Dim i As Integer = 0
 
@@ -167,14 +166,14 @@ Public Class Form2
 
         Form1.TreeView1.Nodes.Clear()
 
-        myNode(0) = Form1.TreeView1.Nodes.Insert(0, "root", "ウェブサイト")
+        Form1.TreeView1.Nodes.Insert(0, "root", "ウェブサイト")
 
         For i = 0 To (txtSaveData.Lines.Length - 1) \ 2 - 1
 
             ' Lines after the first are read in pairs: the odd line is the node text and the even
             ' line after it is the key. For i = 0 the node gets text Lines(1) and key Lines(2);
             ' for i = 1, Lines(3) and Lines(4). Lines(0) is never read.
-            myNode(0) = Form1.TreeView1.Nodes(0).Nodes.Insert(i, txtSaveData.Lines((i * 2) + 2), txtSaveData.Lines((i * 2) + 1))
+            Form1.TreeView1.Nodes(0).Nodes.Insert(i, txtSaveData.Lines((i * 2) + 2), txtSaveData.Lines((i * 2) + 1))
 
         Next
 
